@@ -77,15 +77,15 @@ Public Class BorderProperty
         ' Only direct children of the two groups are updated, so the swatches in grpBorderColor
         ' keep their own borders, and labels are skipped.
         For Each ctrl As Control In Me.grpBorderStyle.Controls
-            If TypeOf (ctrl) Is RectangleShape Then
-                DirectCast(ctrl, RectangleShape).BorderColorDark = color1
-                DirectCast(ctrl, RectangleShape).BorderColorLight = color2
+            If TypeOf (ctrl) Is Renbeto.FenneRex.RectangleShape Then
+                DirectCast(ctrl, Renbeto.FenneRex.RectangleShape).BorderColorDark = color1
+                DirectCast(ctrl, Renbeto.FenneRex.RectangleShape).BorderColorLight = color2
             End If
         Next
         For Each ctrl As Control In Me.grpBorderWidth.Controls
-            If TypeOf (ctrl) Is RectangleShape Then
-                DirectCast(ctrl, RectangleShape).BorderColorDark = color1
-                DirectCast(ctrl, RectangleShape).BorderColorLight = color2
+            If TypeOf (ctrl) Is Renbeto.FenneRex.RectangleShape Then
+                DirectCast(ctrl, Renbeto.FenneRex.RectangleShape).BorderColorDark = color1
+                DirectCast(ctrl, Renbeto.FenneRex.RectangleShape).BorderColorLight = color2
             End If
         Next
     End Sub

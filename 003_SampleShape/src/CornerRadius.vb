@@ -70,7 +70,7 @@ Public Class CornerRadius
 	Private Sub chkBorder_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBorder.CheckedChanged
 		'チェックされていたら枠を描画する
 		If chkBorder.Checked Then
-			rspSampleCorner.BorderStyle = BorderStyleType.Line
+			rspSampleCorner.BorderStyle = BorderStyleType.Solid
 			' The colour is set again on every check. Unchecking changes only the style, so the
 			' colour stays as it was.
 			rspSampleCorner.BorderColorDark = Color.Black

@@ -368,8 +368,8 @@ Partial Class LineShapeProperty
         '
         'LineShape4
         '
-        Me.LineShape4.CapLineEnd = Renbeto.FenneRex.CapLineStyleType.Square
-        Me.LineShape4.CapLineStart = Renbeto.FenneRex.CapLineStyleType.Square
+        Me.LineShape4.CapLineEnd = Renbeto.FenneRex.CapLineStyleType.Suare
+        Me.LineShape4.CapLineStart = Renbeto.FenneRex.CapLineStyleType.Suare
         Me.LineShape4.LineWidth = 5.0!
         Me.LineShape4.Location = New System.Drawing.Point(64, 18)
         Me.LineShape4.Name = "LineShape4"
