@@ -103,7 +103,7 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
 
     '"LineWidth"プロパティの設定/解除
     <Description("線の太さを取得および設定します。既定値は1です。"), _
-    Browsable(True), DefaultValue(1)> _
+    Browsable(True), DefaultValue(1.0F)> _
     Property LineWidth() As Single
         'Getメソッド
         Get
@@ -215,12 +215,12 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
             ' Every other style strokes a pen with caps.
             Select Case _LineStyle
                 Case LineStyleType.Groove, LineStyleType.Ridge
-                    DrawLine_3D()
+                    DrawLine_3D(pe.Graphics)
                 Case LineStyleType.Gradient
-                    DrawLine_Gradient()
+                    DrawLine_Gradient(pe.Graphics)
                 Case Else
                     '上記以外
-                    DrawLine()
+                    DrawLine(pe.Graphics)
             End Select
 
         Catch ex As Exception
@@ -230,7 +230,7 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
 
     'Private Method''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
     '線の描画
-    Private Sub DrawLine()
+    Private Sub DrawLine(ByVal g As Graphics)
         Dim numGapStart As Single       'ギャップ量
         Dim numGapEnd As Single         'ギャップ量
         Dim numDash As Single           'ギャップ量
@@ -279,38 +279,34 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
                 pteLine = New PointF(Me.Width - numDaigonalWidth - numGapEnd, Me.Height - numDaigonalWidth - numGapEnd)
         End Select
 
-        ' A new Graphics is created for the control on every paint. Using disposes it after
-        ' drawing.
-        Using CreateGraphics As Graphics = Me.CreateGraphics
-            CreateGraphics.SmoothingMode = SmoothingMode.AntiAlias
-            CreateGraphics.PixelOffsetMode = PixelOffsetMode.HighQuality
+        g.SmoothingMode = SmoothingMode.AntiAlias
+        g.PixelOffsetMode = PixelOffsetMode.HighQuality
 
-            '線描画の処理
-            Using peLine As Pen = New Pen(Me._LineColorDark, Me._LineWidth)
-                ' This cast depends on each CapLineStyleType member having the same numeric value
-                ' as the Drawing2D.LineCap member it stands for.
-                peLine.StartCap = CType(_CapLineStart, Drawing2D.LineCap)
-                peLine.EndCap = CType(_CapLineEnd, Drawing2D.LineCap)
-                If _LineStyle <> LineStyleType.Double Then
-                    ' This cast depends on the remaining LineStyleType members matching
-                    ' Drawing2D.DashStyle values. Double has no DashStyle equivalent, so it is
-                    ' drawn as a solid compound pen.
-                    peLine.DashStyle = CType(_LineStyle, Drawing2D.DashStyle)
-                Else
-                    peLine.CompoundArray = Constant.DOUBLE_COMPOUND
-                End If
-                ' CapDashStyle values must match Drawing2D.DashCap values. The cast is applied
-                ' even when CapDash is None.
-                peLine.DashCap = CType(_CapDash, System.Drawing.Drawing2D.DashCap)
+        '線描画の処理
+        Using peLine As Pen = New Pen(Me._LineColorDark, Me._LineWidth)
+            ' This cast depends on each CapLineStyleType member having the same numeric value
+            ' as the Drawing2D.LineCap member it stands for.
+            peLine.StartCap = CType(_CapLineStart, Drawing2D.LineCap)
+            peLine.EndCap = CType(_CapLineEnd, Drawing2D.LineCap)
+            If _LineStyle <> LineStyleType.Double Then
+                ' This cast depends on the remaining LineStyleType members matching
+                ' Drawing2D.DashStyle values. Double has no DashStyle equivalent, so it is
+                ' drawn as a solid compound pen.
+                peLine.DashStyle = CType(_LineStyle, Drawing2D.DashStyle)
+            Else
+                peLine.CompoundArray = Constant.DOUBLE_COMPOUND
+            End If
+            ' CapDashStyle values must match Drawing2D.DashCap values. The cast is applied
+            ' even when CapDash is None.
+            peLine.DashCap = CType(_CapDash, System.Drawing.Drawing2D.DashCap)
 
-                'ラインの描画
-                CreateGraphics.DrawLine(peLine, ptsLine, pteLine)
-            End Using
+            'ラインの描画
+            g.DrawLine(peLine, ptsLine, pteLine)
         End Using
     End Sub
 
     '3D線の描画
-    Private Sub DrawLine_3D()
+    Private Sub DrawLine_3D(ByVal g As Graphics)
         ' Groove and Ridge use two bands, each LineWidth thick, that meet on the centre line. The
         ' total thickness is therefore twice LineWidth.
         Dim arrPoints1 As New List(Of PointF)
@@ -369,24 +365,24 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
                 arrPoints2.Add(New PointF(0, 0))
         End Select
 
-        Using CreateGraphics As Graphics = Me.CreateGraphics
-            CreateGraphics.SmoothingMode = SmoothingMode.AntiAlias
-            CreateGraphics.PixelOffsetMode = PixelOffsetMode.HighQuality
+        g.SmoothingMode = SmoothingMode.AntiAlias
+        g.PixelOffsetMode = PixelOffsetMode.HighQuality
 
-            ' Groove puts the dark colour on the first band (above or left) and the light colour
-            ' on the second band. Ridge swaps them.
+        ' Groove puts the dark colour on the first band (above or left) and the light colour
+        ' on the second band. Ridge swaps them.
+        Using brushDark As New SolidBrush(_LineColorDark), brushLight As New SolidBrush(_LineColorLight)
             If _LineStyle = LineStyleType.Groove Then
-                CreateGraphics.FillPolygon(New SolidBrush(_LineColorDark), arrPoints1.ToArray)
-                CreateGraphics.FillPolygon(New SolidBrush(_LineColorLight), arrPoints2.ToArray)
+                g.FillPolygon(brushDark, arrPoints1.ToArray)
+                g.FillPolygon(brushLight, arrPoints2.ToArray)
             ElseIf _LineStyle = LineStyleType.Ridge Then
-                CreateGraphics.FillPolygon(New SolidBrush(_LineColorLight), arrPoints1.ToArray)
-                CreateGraphics.FillPolygon(New SolidBrush(_LineColorDark), arrPoints2.ToArray)
+                g.FillPolygon(brushLight, arrPoints1.ToArray)
+                g.FillPolygon(brushDark, arrPoints2.ToArray)
             End If
         End Using
     End Sub
 
     'Gradationの描画
-    Private Sub DrawLine_Gradient()
+    Private Sub DrawLine_Gradient(ByVal g As Graphics)
         ' A single polygon is filled with either a path gradient or a linear gradient.
         Dim arrPoints1 As New List(Of PointF)
 
@@ -423,30 +419,28 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
                 arrPoints1.Add(New PointF(Me.Width - Me._LineWidth, Me.Height))
         End Select
 
-        Using CreateGraphics As Graphics = Me.CreateGraphics
-            CreateGraphics.SmoothingMode = SmoothingMode.AntiAlias
-            CreateGraphics.PixelOffsetMode = PixelOffsetMode.HighQuality
-            ' Central fades from the light colour at the centre of the band to the dark colour at
-            ' its outline. Every other GradientStyleType value is cast to LinearGradientMode, so
-            ' those values must match that enum.
-            If _GradientStyle = GradientStyleType.Central Then
-                'グラデーション描画
-                Using peGradient As New PathGradientBrush(arrPoints1.ToArray)
-                    peGradient.CenterColor = _LineColorLight
-                    peGradient.SurroundColors = New Color() {_LineColorDark}
-                    'ラインの描画
-                    CreateGraphics.FillPolygon(peGradient, arrPoints1.ToArray, FillMode.Winding)
-                End Using
-            Else
-                'グラデーション描画
-                Using peGradient As New LinearGradientBrush(Me.ClientRectangle, _LineColorDark, _LineColorLight, CType(_GradientStyle, System.Drawing.Drawing2D.LinearGradientMode))
-                    peGradient.GammaCorrection = True
+        g.SmoothingMode = SmoothingMode.AntiAlias
+        g.PixelOffsetMode = PixelOffsetMode.HighQuality
+        ' Central fades from the light colour at the centre of the band to the dark colour at
+        ' its outline. Every other GradientStyleType value is cast to LinearGradientMode, so
+        ' those values must match that enum.
+        If _GradientStyle = GradientStyleType.Central Then
+            'グラデーション描画
+            Using peGradient As New PathGradientBrush(arrPoints1.ToArray)
+                peGradient.CenterColor = _LineColorLight
+                peGradient.SurroundColors = New Color() {_LineColorDark}
+                'ラインの描画
+                g.FillPolygon(peGradient, arrPoints1.ToArray, FillMode.Winding)
+            End Using
+        Else
+            'グラデーション描画
+            Using peGradient As New LinearGradientBrush(Me.ClientRectangle, _LineColorDark, _LineColorLight, CType(_GradientStyle, System.Drawing.Drawing2D.LinearGradientMode))
+                peGradient.GammaCorrection = True
 
-                    'ラインの描画
-                    CreateGraphics.FillPolygon(peGradient, arrPoints1.ToArray, FillMode.Winding)
-                End Using
-            End If
-        End Using
+                'ラインの描画
+                g.FillPolygon(peGradient, arrPoints1.ToArray, FillMode.Winding)
+            End Using
+        End If
     End Sub
 
     ''' <summary>

@@ -96,7 +96,7 @@ Partial Public Class RectangleShape
     Private _BorderWidth As Single = 1.0F
     <System.ComponentModel.Description("枠線の太さい色を取得および設定します。"), _
      System.ComponentModel.Browsable(True), _
-    System.ComponentModel.DefaultValue(1I)> _
+    System.ComponentModel.DefaultValue(1.0F)> _
     Public Property BorderWidth() As Single
         Get
             Return _BorderWidth
@@ -268,8 +268,9 @@ Partial Public Class RectangleShape
             ' BorderWidth 4 give (10 - 2) * 2 = 16.
             Dim corner As Single = (_CornerRadius - p) * 2
 
-            ' Radii of 0 or 1 use the square-cornered drawing.
-            If _CornerRadius <= 1 Then
+            ' Radii of 0 or 1, and radii too small to round the inside of the border, use the
+            ' square-cornered drawing.
+            If _CornerRadius <= 1 OrElse corner <= 0 Then
                 Select Case _BorderStyle
                     Case BorderStyleType.Groove, BorderStyleType.Ridge
                         CreateRectangle3DLine(g, rc)
@@ -518,6 +519,7 @@ Partial Public Class RectangleShape
                 g.DrawPath(pen, gpath)
             End Using
         End If
+        gpath.Dispose()
     End Sub
 
     '   /*
@@ -530,6 +532,7 @@ Partial Public Class RectangleShape
             Dim gpath As GraphicsPath = CreateRoundRectanglePath(rect, corner)
 
             Me.Fill(g, gpath)
+            gpath.Dispose()
         End If
 
         If _BorderStyle <> BorderStyleType.None Then
@@ -573,6 +576,8 @@ Partial Public Class RectangleShape
             Finally
                 penDark.Dispose()
                 penLight.Dispose()
+                gpath1.Dispose()
+                gpath2.Dispose()
             End Try
         End If
     End Sub
@@ -585,6 +590,10 @@ Partial Public Class RectangleShape
         ' Two outlines of the same size are offset diagonally by one border width. Example: rect
         ' (2, 2, 96, 36) with BorderWidth 4 gives rect2 (2, 2, 92, 32) and rect3 (6, 6, 92, 32).
         corner -= _BorderWidth
+        If corner <= 0 Then
+            CreateRectangle3DLine(g, rect)
+            Return
+        End If
 
         Dim rect2 As RectangleF = rect
         rect2.Width -= _BorderWidth
@@ -620,6 +629,8 @@ Partial Public Class RectangleShape
         Finally
             penDark.Dispose()
             penLight.Dispose()
+            gpath1.Dispose()
+            gpath2.Dispose()
         End Try
     End Sub
 
@@ -627,15 +638,18 @@ Partial Public Class RectangleShape
     ''' The rectangle is wrapped in a path so a single overload handles every fill style.
     ''' </summary>
     Private Sub Fill(ByVal g As Graphics, ByVal rect As RectangleF)
-        Dim gpath As New GraphicsPath
-        gpath.AddRectangle(rect)
-        Fill(g, gpath)
+        Using gpath As New GraphicsPath
+            gpath.AddRectangle(rect)
+            Fill(g, gpath)
+        End Using
     End Sub
 
     Private Sub Fill(ByVal g As Graphics, ByVal gpath As GraphicsPath)
         Select Case _FillStyle
             Case FillStyleType.Solid
-                g.FillPath(New SolidBrush(_FillColor1), gpath)
+                Using br As New SolidBrush(_FillColor1)
+                    g.FillPath(br, gpath)
+                End Using
 
             Case FillStyleType.Gradient
                 ' Central puts FillColor2 in the middle, fading to FillColor1 at the path edge.
