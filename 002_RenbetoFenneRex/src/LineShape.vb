@@ -42,7 +42,7 @@ System.ComponentModel.LicenseProviderAttribute(GetType(Renbeto.LicenseProviderFo
     End Sub
 
     'Event Method''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-    Private Sub CustomButton_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub LineShape_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         'ライセンスキーを解放する
         If Not (_license Is Nothing) Then
             ' Clearing the field after Dispose makes any later call skip the licence.

@@ -43,7 +43,7 @@ Partial Public Class RectangleShape
     ''' This runs on the control's own Disposed event and releases the license taken in the
     ''' constructor. The Nothing check makes a second call harmless.
     ''' </summary>
-    Private Sub CustomButton_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+    Private Sub RectangleShape_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
         If Not _license Is Nothing Then
             _license.Dispose()
             _license = Nothing
