@@ -262,7 +262,7 @@ Partial Public Class RectangleShape
             ' Pen strokes are centered on the path, so the shape is inset by half the border width
             ' to keep the whole stroke inside the control. Example: BorderWidth 4 gives p = 2 and
             ' rc = (2, 2, Width - 4, Height - 4).
-            Dim p As Single = CType(_BorderWidth / 2, Single)
+            Dim p As Single = _BorderWidth / 2
             Dim rc As New RectangleF(p, p, Me.Width - p * 2, Me.Height - p * 2)
             ' This is the arc diameter for the inset rectangle. Example: CornerRadius 10 and
             ' BorderWidth 4 give (10 - 2) * 2 = 16.
@@ -364,14 +364,14 @@ Partial Public Class RectangleShape
                 points.Add(New PointF(_BorderWidth, 0))
                 points.Add(New PointF(_BorderWidth, Me.Height - _BorderWidth))
                 points.Add(New PointF(0, Me.Height))
-                g.FillPolygon(solidBrushDark, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushDark, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(0, 0))
                 points.Add(New PointF(Me.Width, 0))
                 points.Add(New PointF(Me.Width - _BorderWidth, _BorderWidth))
                 points.Add(New PointF(0, _BorderWidth))
-                g.FillPolygon(solidBrushDark, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushDark, points.ToArray)
                 points.Clear()
 
                 ' // 右側／下
@@ -379,14 +379,14 @@ Partial Public Class RectangleShape
                 points.Add(New PointF(Me.Width, Me.Height))
                 points.Add(New PointF(Me.Width, Me.Height - _BorderWidth))
                 points.Add(New PointF(0 + _BorderWidth, Me.Height - _BorderWidth))
-                g.FillPolygon(solidBrushLight, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushLight, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(Me.Width, 0))
                 points.Add(New PointF(Me.Width, Me.Height))
                 points.Add(New PointF(Me.Width - _BorderWidth, Me.Height))
                 points.Add(New PointF(Me.Width - _BorderWidth, 0 + _BorderWidth))
-                g.FillPolygon(solidBrushLight, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushLight, points.ToArray)
 
             Finally
                 solidBrushDark.Dispose()
@@ -433,14 +433,14 @@ Partial Public Class RectangleShape
                 points.Add(New PointF(_BorderWidth, 0))
                 points.Add(New PointF(_BorderWidth, Me.Height - _BorderWidth))
                 points.Add(New PointF(0, Me.Height))
-                g.FillPolygon(solidBrushDark, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushDark, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(0 + _BorderWidth, 0))
                 points.Add(New PointF(_BorderWidth * 2, 0))
                 points.Add(New PointF(_BorderWidth * 2, Me.Height - _BorderWidth * 2))
                 points.Add(New PointF(0 + _BorderWidth, Me.Height - _BorderWidth))
-                g.FillPolygon(solidBrushLight, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushLight, points.ToArray)
                 points.Clear()
 
                 ' // 左側／上
@@ -448,14 +448,14 @@ Partial Public Class RectangleShape
                 points.Add(New PointF(Me.Width, 0))
                 points.Add(New PointF(Me.Width - _BorderWidth, _BorderWidth))
                 points.Add(New PointF(0, _BorderWidth))
-                g.FillPolygon(solidBrushDark, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushDark, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(_BorderWidth, _BorderWidth))
                 points.Add(New PointF(Me.Width - _BorderWidth, _BorderWidth))
                 points.Add(New PointF(Me.Width - _BorderWidth * 2, _BorderWidth * 2))
                 points.Add(New PointF(_BorderWidth, _BorderWidth * 2))
-                g.FillPolygon(solidBrushLight, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushLight, points.ToArray)
                 points.Clear()
 
                 ' // 右側／下
@@ -463,28 +463,28 @@ Partial Public Class RectangleShape
                 points.Add(New PointF(Me.Width, Me.Height))
                 points.Add(New PointF(Me.Width, Me.Height - _BorderWidth))
                 points.Add(New PointF(0 + _BorderWidth, Me.Height - _BorderWidth))
-                g.FillPolygon(solidBrushLight, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushLight, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(0 + _BorderWidth, Me.Height - BorderWidth))
                 points.Add(New PointF(Me.Width - BorderWidth, Me.Height - BorderWidth))
                 points.Add(New PointF(Me.Width - BorderWidth, Me.Height - _BorderWidth * 2))
                 points.Add(New PointF(0 + _BorderWidth * 2, Me.Height - _BorderWidth * 2))
-                g.FillPolygon(solidBrushDark, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushDark, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(Me.Width, 0))
                 points.Add(New PointF(Me.Width, Me.Height))
                 points.Add(New PointF(Me.Width - _BorderWidth, Me.Height))
                 points.Add(New PointF(Me.Width - _BorderWidth, 0 + _BorderWidth))
-                g.FillPolygon(solidBrushLight, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushLight, points.ToArray)
                 points.Clear()
 
                 points.Add(New PointF(Me.Width - _BorderWidth, _BorderWidth))
                 points.Add(New PointF(Me.Width - _BorderWidth, Me.Height - _BorderWidth))
                 points.Add(New PointF(Me.Width - _BorderWidth * 2, Me.Height - _BorderWidth))
                 points.Add(New PointF(Me.Width - _BorderWidth * 2, _BorderWidth * 2))
-                g.FillPolygon(solidBrushDark, CType(points.ToArray, System.Drawing.PointF()))
+                g.FillPolygon(solidBrushDark, points.ToArray)
 
             Finally
                 solidBrushDark.Dispose()
