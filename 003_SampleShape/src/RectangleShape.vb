@@ -9,43 +9,43 @@ Public Class RectangleShape
     Private Sub Initialize()
 
         Me.lblTitle.Text = "RectangleShape"
-        ' Chr(13) + Chr(10) starts a new line. The labels are AutoSize, so each one grows to fit
+        ' vbCrLf starts a new line. The labels are AutoSize, so each one grows to fit
         ' its lines, whatever its designer size.
-        Me.lblBorderColorDark.Text = "枠線の濃い色を取得および設定します。" + Chr(13) + Chr(10) + _
-               "BorderStyleプロパティがNoneの場合、このプロパティは無視されます。" + Chr(13) + Chr(10) + _
+        Me.lblBorderColorDark.Text = "枠線の濃い色を取得および設定します。" + vbCrLf + _
+               "BorderStyleプロパティがNoneの場合、このプロパティは無視されます。" + vbCrLf + _
                "既定値：System.Drawing.Color.Black"
         Me.lblBorderColorLight.Text = _
-               "枠線の明るい色を取得および設定します。" + Chr(13) + Chr(10) + _
-               "BorderStyleプロパティがGroove、Ridge、Inset、Outsetの場合、このプロパティは有効です。" + Chr(13) + Chr(10) + _
+               "枠線の明るい色を取得および設定します。" + vbCrLf + _
+               "BorderStyleプロパティがGroove、Ridge、Inset、Outsetの場合、このプロパティは有効です。" + vbCrLf + _
                "既定値：System.Drawing.Color.White"
         Me.lblBorderStyle.Text = _
-               "枠線の種類を取得および設定します。" + Chr(13) + Chr(10) + _
+               "枠線の種類を取得および設定します。" + vbCrLf + _
                "既定値：BorderStyleType.Solid"
         Me.lblBorderWidth.Text = _
-               "枠線の太さを取得および設定します。" + Chr(13) + Chr(10) + _
+               "枠線の太さを取得および設定します。" + vbCrLf + _
                "既定値：1"
         Me.lblCornerRadius.Text = _
-               "コーナーを丸める領域の半径を取得および設定します。" + Chr(13) + Chr(10) + _
+               "コーナーを丸める領域の半径を取得および設定します。" + vbCrLf + _
                "既定値：0"
         Me.lblFillColor1.Text = _
-               "塗りつぶしの色を取得および設定します。" + Chr(13) + Chr(10) + _
-               "FillStyleプロパティがNoneの場合、このプロパティは無視されます。" + Chr(13) + Chr(10) + _
+               "塗りつぶしの色を取得および設定します。" + vbCrLf + _
+               "FillStyleプロパティがNoneの場合、このプロパティは無視されます。" + vbCrLf + _
                "既定値：System.Drawing.Color.Transparent"
         Me.lblFillColor2.Text = _
-               "塗りつぶしの色を取得および設定します。" + Chr(13) + Chr(10) + _
-               "FillStyleプロパティがNone、Solidの場合、このプロパティは無視されます。" + Chr(13) + Chr(10) + _
+               "塗りつぶしの色を取得および設定します。" + vbCrLf + _
+               "FillStyleプロパティがNone、Solidの場合、このプロパティは無視されます。" + vbCrLf + _
                "既定値：System.Drawing.Color.White"
         Me.lblFillGradientStyle.Text = _
-               "塗りつぶしのグラデーションの種類を取得および設定します。" + Chr(13) + Chr(10) + _
-               "FillStyleプロパティがGradientの場合、このプロパティは有効です。" + Chr(13) + Chr(10) + _
-               "FillColor1プロパティからFillColor2プロパティで指定した色までのグラデーションを作成します。" + Chr(13) + Chr(10) + _
+               "塗りつぶしのグラデーションの種類を取得および設定します。" + vbCrLf + _
+               "FillStyleプロパティがGradientの場合、このプロパティは有効です。" + vbCrLf + _
+               "FillColor1プロパティからFillColor2プロパティで指定した色までのグラデーションを作成します。" + vbCrLf + _
                "既定値：GradientStyleType.Horizontal"
         Me.lblFillStyle.Text = _
-               "塗りつぶしの種類を取得および設定します。" + Chr(13) + Chr(10) + _
+               "塗りつぶしの種類を取得および設定します。" + vbCrLf + _
                "既定値：FillStyleType.None"
 
-        Me.lblCaution.Text = "【注意】" + Chr(13) + Chr(10) + _
-                             "BackColorプロパティ、ForeColorプロパティでは、RectangleShapeコントロールの色の設定を行うことができません。" + Chr(13) + Chr(10) + _
+        Me.lblCaution.Text = "【注意】" + vbCrLf + _
+                             "BackColorプロパティ、ForeColorプロパティでは、RectangleShapeコントロールの色の設定を行うことができません。" + vbCrLf + _
                              "FillStyleプロパティ、FillColor1プロパティ等をご使用ください。"
     End Sub
 
