@@ -56,14 +56,14 @@ Public Class RectangleShape
     Private Sub linkBorder_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkBorderColorDark.LinkClicked, linkBorderColorLight.LinkClicked, linkBorderStyle.LinkClicked, linkBorderWidth.LinkClicked
         ' Using disposes the dialog after it closes, because a form shown with ShowDialog is only
         ' hidden on close, not disposed.
-        Using shape As New BorderProperty
-            shape.ShowDialog()
+        Using frm As New BorderProperty
+            frm.ShowDialog()
         End Using
     End Sub
 
     Private Sub linkCornerRadius_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkCornerRadius.LinkClicked
-        Using shape As New CornerRadius
-            shape.ShowDialog()
+        Using frm As New CornerRadius
+            frm.ShowDialog()
         End Using
     End Sub
 
@@ -71,8 +71,8 @@ Public Class RectangleShape
     ''' The four fill links likewise share one handler and all open FillProperty.
     ''' </summary>
     Private Sub linkFillStyle_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles linkFillStyle.LinkClicked, linkFillColor1.LinkClicked, linkFillColor2.LinkClicked, linkFillGradientStyle.LinkClicked
-        Using shape As New FillProperty
-            shape.ShowDialog()
+        Using frm As New FillProperty
+            frm.ShowDialog()
         End Using
     End Sub
 
